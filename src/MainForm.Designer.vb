@@ -1,0 +1,57 @@
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TxtFcr20 As System.Windows.Forms.MenuItem
+    Friend WithEvents TxtFcr30 As System.Windows.Forms.MenuItem
+    Friend WithEvents TxtFcr40 As System.Windows.Forms.MenuItem
+    Friend WithEvents TxtFcr50 As System.Windows.Forms.MenuItem
+    Friend WithEvents CmbModEleDam As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbModEResi As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbModEleDamUp As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbModResi As System.Windows.Forms.ComboBox
+    Friend WithEvents ChkModEleDamUp As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkModEResi As System.Windows.Forms.CheckBox
+    Friend WithEvents ListView1 As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ChkModMf As System.Windows.Forms.CheckBox
+    Friend WithEvents LblModMf As System.Windows.Forms.Label
+    Friend WithEvents TxtModMf As System.Windows.Forms.TextBox
+    Friend WithEvents ContextMf As System.Windows.Forms.ContextMenu
+    Friend WithEvents TxtMf20 As System.Windows.Forms.MenuItem
+    Friend WithEvents TxtMf40 As System.Windows.Forms.MenuItem
+    Friend WithEvents TxtMf60 As System.Windows.Forms.MenuItem
+    Friend WithEvents TxtMf80 As System.Windows.Forms.MenuItem
+    Friend WithEvents TxtMf100 As System.Windows.Forms.MenuItem
+    Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
+    Friend WithEvents MenuExit As System.Windows.Forms.MenuItem
+    Friend WithEvents BtnRuneExr As System.Windows.Forms.Button
+    Friend WithEvents BtnRuneSmr As System.Windows.Forms.Button
+    Friend WithEvents BtnRuneCmn As System.Windows.Forms.Button
+    Friend WithEvents BtnBaseMele As System.Windows.Forms.Button
+    Friend WithEvents BtnBaseMissile As System.Windows.Forms.Button
+    Friend WithEvents BtnBaseMace As System.Windows.Forms.Button
+    Friend WithEvents BtnBaseShld As System.Windows.Forms.Button
+    Friend WithEvents BtnBaseHelm As System.Windows.Forms.Button
+    Friend WithEvents LblModFree1 As System.Windows.Forms.Label
+    Friend WithEvents LblModFree2 As System.Windows.Forms.Label
+    Friend WithEvents LblModFree3 As System.Windows.Forms.Label
+    Friend WithEvents LblModFree4 As System.Windows.Forms.Label
+    Friend WithEvents BtnBaseGear As System.Windows.Forms.Button
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GrpRuneCkmode As System.Windows.Forms.GroupBox
+    Friend WithEvents RdoRuneCkmode1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RdoRuneCkmode2 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabRWBody As System.Windows.Forms.TabPage
+    Friend WithEvents TabRWCmnt As System.Windows.Forms.TabPage
+    Friend WithEvents RTxtModBody As System.Windows.Forms.RichTextBox
+    Friend WithEvents TaBody As System.Windows.Forms.TabControl
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents TxtRWCmnt As System.Windows.Forms.Label
+    Friend WithEvents GrpModLvl As System.Windows.Forms.GroupBox
+    Friend WithEvents ChkModLvl As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtModLvlMin As System.Windows.Forms.TextBox
+    Friend WithEvents TxtModLvlMax As System.Windows.Forms.TextBox
+End Class
