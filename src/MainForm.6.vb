@@ -9,20 +9,20 @@ Partial Public Class MainForm
         Dim tp As SaveObject
         tp = CType(reader.Deserialize(file), SaveObject)
         file.Close()
-        ldata = tp
+        o = tp
         Dim str() As String
         ' The saved font text is comma-separated, and the value is whatever follows the first "="
         ' in each part. For example, "Name=Arial" has length 10 and "=" at position 5, so Right
         ' keeps "Arial". The size text is converted to a number when passed to Font.
-        str = Split(ldata.myFont, ",")
+        str = Split(o.myFont, ",")
         Dim myName = Strings.Right(str(0), str(0).Length - InStr(str(0), "="))
         Dim mySize = Strings.Right(str(1), str(1).Length - InStr(str(1), "="))
         myFont = New Font(myName, mySize)
         RTxtModBody.Font = myFont
-        FrmSeting.LstLang.SelectedItem = ldata.Lang
-        For k As Integer = 0 To ldata.Pacth.Length - 1
+        FrmSeting.LstLang.SelectedItem = o.Lang
+        For k As Integer = 0 To o.Pacth.Length - 1
             ' Each saved value is an item index into ClstPacth and must be within its item count.
-            FrmSeting.ClstPacth.SetItemChecked(ldata.Pacth(k), True)
+            FrmSeting.ClstPacth.SetItemChecked(o.Pacth(k), True)
         Next
         AddHandler ListView1.ColumnClick, AddressOf ListView1_ColumnClick
         listViewItemSorter = New ListViewItemComparer
