@@ -477,6 +477,8 @@ Partial Public Class MainForm
                 strSocket = " Socket  "
         End Select
 
+        ' Shown first, so that the text box has its handle and takes the colours set below.
+        frmDetail.Show()
         With frmDetail
             ' Each double-click builds a new Form2, so removing its second tab for a record
             ' without a comment affects only this window.
@@ -507,7 +509,6 @@ Partial Public Class MainForm
             End With
         End With
 
-        frmDetail.Show()
         ' The opacity ramp runs only when the platform is Win32NT and the major version is 5. It
         ' steps from 0 to 1 by 0.02, which is about 50 assignments, all made inside this handler
         ' after Show.
