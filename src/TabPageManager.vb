@@ -17,9 +17,9 @@ Public Class TabPageManager
     ''' <summary>
     ''' index is the page's place when every page is shown.
     ''' </summary>
-    Public Sub ChangeTabPageVisible(ByVal index As Integer, ByVal v As Boolean)
-        If _tabControl.TabPages.Contains(_tabPages(index)) = v Then Exit Sub
-        If v Then
+    Public Sub ChangeTabPageVisible(ByVal index As Integer, ByVal visible As Boolean)
+        If _tabControl.TabPages.Contains(_tabPages(index)) = visible Then Exit Sub
+        If visible Then
             ' The page goes back after the pages before it that are shown now.
             Dim pos As Integer = 0
             For i As Integer = 0 To index - 1
