@@ -655,7 +655,6 @@ Partial Public Class MainForm
         '
         Me.CmbRune.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.CmbRune.Enabled = False
-        Me.CmbRune.ItemHeight = 12
         Me.CmbRune.Items.AddRange(New Object() {"El", "Eld", "Tir", "Nef", "Eth", "Ith", "Tal", "Ral", "Ort", "Thul", "Amn", "Sol", "Shael", "Dol", "Hel", "Io", "Lum", "Ko", "Fal", "Lem", "Pul", "Um", "Mal", "Ist", "Gul", "Vex", "Ohm", "Lo", "Sur", "Ber", "Jar", "Cham", "Zod"})
         Me.CmbRune.Location = New System.Drawing.Point(24, 48)
         Me.CmbRune.Name = "CmbRune"
@@ -1321,7 +1320,6 @@ Partial Public Class MainForm
         'CmbModEleDamUp
         '
         Me.CmbModEleDamUp.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.CmbModEleDamUp.ItemHeight = 12
         Me.CmbModEleDamUp.Items.AddRange(New Object() {"炎", "雷", "冷気", "毒"})
         Me.CmbModEleDamUp.Location = New System.Drawing.Point(128, 280)
         Me.CmbModEleDamUp.Name = "CmbModEleDamUp"
@@ -1332,7 +1330,6 @@ Partial Public Class MainForm
         'CmbModEResi
         '
         Me.CmbModEResi.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.CmbModEResi.ItemHeight = 12
         Me.CmbModEResi.Items.AddRange(New Object() {"炎", "雷", "冷気", "毒"})
         Me.CmbModEResi.Location = New System.Drawing.Point(128, 256)
         Me.CmbModEResi.Name = "CmbModEResi"
@@ -1343,7 +1340,6 @@ Partial Public Class MainForm
         'CmbModResi
         '
         Me.CmbModResi.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.CmbModResi.ItemHeight = 12
         Me.CmbModResi.Items.AddRange(New Object() {"炎", "雷", "冷気", "毒", "全耐性"})
         Me.CmbModResi.Location = New System.Drawing.Point(112, 208)
         Me.CmbModResi.Name = "CmbModResi"
@@ -1354,7 +1350,6 @@ Partial Public Class MainForm
         'CmbModEleDam
         '
         Me.CmbModEleDam.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.CmbModEleDam.ItemHeight = 12
         Me.CmbModEleDam.Items.AddRange(New Object() {"炎", "雷", "冷気", "毒", "無属性", "全合計"})
         Me.CmbModEleDam.Location = New System.Drawing.Point(112, 64)
         Me.CmbModEleDam.Name = "CmbModEleDam"
