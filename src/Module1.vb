@@ -1132,25 +1132,23 @@ ModC4:
                         Select Case RWRune(i, RWIndex)
                             Case 0
                                 Exit For
-                            ' Runes sit in three columns of 11 boxes spaced 32 px apart. Codes 1
-                            ' to 11 align with Chkrune(0), codes 12 to 22 with Chkrune(11), and
-                            ' codes 23 to 33 with Chkrune(23). For example, rune 15 is drawn at y
-                            ' = 3 * 32 + Chkrune(11).Top - 1.
+                            ' Runes sit in three columns of 11 boxes. Codes 1 to 11 share the
+                            ' column of Chkrune(0), codes 12 to 22 that of Chkrune(11), and codes
+                            ' 23 to 33 that of Chkrune(23). Each outline stands at the height of
+                            ' its own box, Chkrune(code - 1).
                             Case 1 To 11
                                 pos1.X = Chkrune(0).Left - 3
-                                pos1.Y = (RWRune(i, RWIndex) - 1) * 32 + Chkrune(0).Top - 1
+                                pos1.Y = Chkrune(RWRune(i, RWIndex) - 1).Top - 1
                                 ' Each outline starts 3 px left of and 1 px above its box, and is
                                 ' 4 px wider and 2 px taller than the box.
                                 g1.DrawRectangle(Pen1, pos1.X, pos1.Y, Chkrune(0).Width + 4, Chkrune(0).Height + 2)
                             Case 12 To 22
                                 pos1.X = Chkrune(11).Left - 3
-                                pos1.Y = (RWRune(i, RWIndex) - 12) * 32 + Chkrune(11).Top - 1
+                                pos1.Y = Chkrune(RWRune(i, RWIndex) - 1).Top - 1
                                 g1.DrawRectangle(Pen1, pos1.X, pos1.Y, Chkrune(11).Width + 4, Chkrune(11).Height + 2)
                             Case 23 To 33
                                 pos1.X = Chkrune(23).Left - 3
-                                ' Chkrune(23) is code 24, so code 23 lands one row, 32 px, above
-                                ' it.
-                                pos1.Y = (RWRune(i, RWIndex) - 24) * 32 + Chkrune(23).Top - 1
+                                pos1.Y = Chkrune(RWRune(i, RWIndex) - 1).Top - 1
                                 g1.DrawRectangle(Pen1, pos1.X, pos1.Y, Chkrune(23).Width + 4, Chkrune(23).Height + 2)
                         End Select
                     Next i

@@ -126,6 +126,9 @@ Public Class JobTests
         Assert.Contains("全耐性 +25%" & vbNewLine & "凍結しない", Main.RTxtModBody.Text)
         Assert.Same(Main.TabRWCmnt, Main.TaBody.TabPages(1))
         Assert.Equal("凍結しなくなる。" & vbNewLine & "術者向けで安い。", Main.TxtRWCmnt.Text)
+        Assert.True(Outlined(Main.ChkRune5)) ' Eth
+        Assert.False(Outlined(Main.ChkRune4)) ' Nef
+        Assert.True(Outlined(Main.ChkRune13)) ' Shael
         SelectRow("Lore")
         Assert.Equal(1, Main.TaBody.TabCount)
         Assert.Equal("", Main.TxtRWCmnt.Text)

@@ -83,6 +83,20 @@ Public Class Program
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' The screen shows DrawRectangle's blue outline just left of the box, at its mid-height.
+    ''' </summary>
+    Protected Shared Function Outlined(ByVal box As Control) As Boolean
+        Dim shot As New Bitmap(6, 1)
+        Using g As Graphics = Graphics.FromImage(shot)
+            g.CopyFromScreen(box.Parent.PointToScreen(New Point(box.Left - 6, box.Top + box.Height \ 2)), Point.Empty, shot.Size)
+        End Using
+        For x As Integer = 0 To 5
+            If shot.GetPixel(x, 0).ToArgb() = Color.RoyalBlue.ToArgb() Then Return True
+        Next
+        Return False
+    End Function
+
     Protected Function Field(Of T)(ByVal owner As Object, ByVal name As String) As T
         Return CType(owner.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(owner), T)
     End Function
