@@ -186,9 +186,11 @@ Partial Public Class MainForm
 
     Private Sub MainForm_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
         ' When the wheel turns over the list area, the list takes focus so that it receives the
-        ' wheel scroll.
-        If e.X >= ListView1.Left And e.X <= ListView1.Left + ListView1.Width AndAlso e.Y >= ListView1.Top And _
-          e.Y <= ListView1.Top + ListView1.Height Then
+        ' wheel scroll. The pointer is read in the form's own coordinates: Mono hands e.X and e.Y
+        ' relative to the focused control.
+        Dim p As Point = PointToClient(MousePosition)
+        If p.X >= ListView1.Left And p.X <= ListView1.Left + ListView1.Width AndAlso p.Y >= ListView1.Top And _
+          p.Y <= ListView1.Top + ListView1.Height Then
             ListView1.Focus()
         End If
     End Sub

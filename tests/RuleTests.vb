@@ -111,6 +111,16 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub WheelOverTheListFocusesItWhereverFocusWas()
+        Start()
+        Main.ChkRuneMain.Focus()
+        Cursor.Position = Main.ListView1.PointToScreen(New Point(10, 10))
+        ' Mono hands the wheel's position relative to the focused control.
+        Raise(Main, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 5, 5, -120))
+        Assert.True(Main.ListView1.Focused)
+    End Sub
+
+    <Fact>
     Public Sub AnotherColumnKeepsTheSortOrder()
         Start()
         Raise(Main.ListView1, "OnColumnClick", New ColumnClickEventArgs(5))
