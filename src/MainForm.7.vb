@@ -403,13 +403,15 @@ Partial Public Class MainForm
 #End Region
 
     Private Sub ListView1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
+        ' Rebuilding the list can raise this with no row selected; there is nothing to show then.
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
         ' This switches to the first tab before tab 1 may be hidden below.
         TaBody.SelectedIndex = 0
         Dim intIndex As Integer
-        Dim strName As String = ListView1.FocusedItem.Text
+        Dim strName As String = ListView1.SelectedItems(0).Text
         Dim strSocket As String
 
-        ' Only the first record whose name equals the focused item's text is used.
+        ' Only the first record whose name equals the selected item's text is used.
         For intIndex = 0 To MaxRecord - 1
             If RWName(intIndex) = strName Then
                 Exit For

@@ -132,6 +132,9 @@ Public Class JobTests
         SelectRow("Lore")
         Assert.Equal(1, Main.TaBody.TabCount)
         Assert.Equal("", Main.TxtRWCmnt.Text)
+        Press(Main.ListView1, Keys.Down)
+        Assert.Equal("Rhyme", Main.ListView1.SelectedItems(0).Text)
+        Assert.StartsWith("Rhyme", Main.RTxtModBody.Text)
     End Sub
 
     <Fact>

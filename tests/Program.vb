@@ -84,6 +84,15 @@ Public Class Program
     End Sub
 
     ''' <summary>
+    ''' A key pressed on the focused control, handed to it as the message loop does.
+    ''' </summary>
+    Protected Shared Sub Press(ByVal c As Control, ByVal key As Keys)
+        Dim keyDown As Message = Message.Create(c.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+        c.PreProcessMessage(keyDown)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
     ''' The screen shows DrawRectangle's blue outline just left of the box, at its mid-height.
     ''' </summary>
     Protected Shared Function Outlined(ByVal box As Control) As Boolean
