@@ -120,6 +120,7 @@ Public Class Form3
         ' background there.
         TransColor = RuneImg.GetPixel(1, 1) 'ビットマップの透過色を取り出す
         RuneImg.MakeTransparent(TransColor) '取り出した透過色を背景色を透過色として設定
+        If PctRunes.Image IsNot Nothing Then PctRunes.Image.Dispose()
         PctRunes.Image = CType(RuneImg, Image) '画像のセット
     End Sub
 

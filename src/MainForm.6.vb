@@ -5,10 +5,10 @@ Partial Public Class MainForm
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim reader As New XmlSerializer(GetType(SaveObject))
-        Dim file As New FileStream(Application.StartupPath + "\data\app.conf", FileMode.Open)
         Dim tp As SaveObject
-        tp = CType(reader.Deserialize(file), SaveObject)
-        file.Close()
+        Using file As New FileStream(Application.StartupPath + "\data\app.conf", FileMode.Open)
+            tp = CType(reader.Deserialize(file), SaveObject)
+        End Using
         o = tp
         Dim str() As String
         ' The saved font text is comma-separated, and the value is whatever follows the first "="

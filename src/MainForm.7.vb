@@ -607,8 +607,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub MenuAbout_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuAbout.Click
+        AboutForm.ActiveControl = AboutForm.Button1
         AboutForm.ShowDialog()
-        AboutForm.Button1.Focus()
     End Sub
 
     Private Sub BtnRuneCmn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnRuneCmn.Click

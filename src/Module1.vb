@@ -1155,6 +1155,7 @@ ModC4:
                 End If
 
                 g1.Dispose()
+                Pen1.Dispose()
             Case 1
                 Pen1 = New Pen(Color.IndianRed, 2)
                 Dim g2 As Graphics = Grp2.CreateGraphics()
@@ -1365,6 +1366,7 @@ ModC4:
                 g3.Dispose()
                 g4.Dispose()
                 gT.Dispose()
+                Pen1.Dispose()
         End Select
 
         PaintFlag = 0
