@@ -150,11 +150,11 @@ Partial Public Class MainForm
         Dim iFileHandle As Integer
 
         iFileHandle = FreeFile()
-        FileOpen(iFileHandle, Application.StartupPath + "\data\RWProperty.dat", OpenMode.Random, OpenAccess.Read, , 160)
+        FileOpen(iFileHandle, Application.StartupPath + "\data\RWProperty.dat", OpenMode.Random, OpenAccess.Read, , RecordLength)
         ' Each record is 160 bytes, so the record count is the file length divided by 160. For
         ' example, a 16000-byte file holds 100 records. An empty file gives zero records, and the
         ' arrays below are then empty.
-        RecordNum = LOF(iFileHandle) / 160
+        RecordNum = LOF(iFileHandle) / RecordLength
         MaxRecord = RecordNum
         Dim b(0 To RecordNum - 1) As RWDB
         ReDim RWName(0 To RecordNum - 1)

@@ -287,7 +287,7 @@ Partial Public Class MainForm
 
         ' Each record is a fixed 480 bytes and FileGet numbers records from 1, so record i goes
         ' into array slot i - 1.
-        FileOpen(c, f & "\RWBody.dat", OpenMode.Random, OpenAccess.Read, , 480)
+        FileOpen(c, f & "\RWBody.dat", OpenMode.Random, OpenAccess.Read, , RecordLengthB)
         Dim RWBDY(RecordNum - 1) As RWBDY
         ReDim RWBaseName(RecordNum - 1)
         ReDim RWMember(RecordNum - 1)
