@@ -17,9 +17,8 @@ Public Class Form2
 
     Private Sub ConTxtFrm2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConTxtFrm2.Click
         'テキストボックスの選択範囲をクリップボードへコピー
-        Dim SelText As String = RTxtModBody2.SelectedText
         'クリップボードにデータを設定
-        Clipboard.SetDataObject(SelText, True)
+        Clipboard.SetDataObject(RTxtModBody2.SelectedText, True)
     End Sub
 
     ''' <summary>
@@ -29,11 +28,10 @@ Public Class Form2
     Private Sub Form2_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         'OSにあったエフェクト
         Dim i As Double
-        Dim Oversion As OperatingSystem = Environment.OSVersion
         ' Xcount records that the fade has run, so a later Closing does not repeat it.
         If Xcount = False Then
             If Environment.OSVersion.Platform = PlatformID.Win32NT Then
-                If Oversion.Version.Major = 5 Then
+                If Environment.OSVersion.Version.Major = 5 Then
                     For i = 1 To 0 Step -0.02
                         Opacity = i
                     Next

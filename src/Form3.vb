@@ -36,11 +36,8 @@ Public Class Form3
         PTrune = Rnd()
         'ルーンのイメージリストのインデックス
         Dim Number As Integer
-        '実際の抽選関数に代入されたランダムな数によって、関数処理を打ち切る際に使用。
-        Dim Slct As Single
-        Slct = PTrune
         '分岐処理
-        Select Case Slct
+        Select Case PTrune
             ' Neighbouring ranges share their end points, and Select Case takes the first match,
             ' so a value on a boundary goes to the earlier case. For example, 0.3 falls in the Eld
             ' band and gives index 1, and El covers 0.2156 - 0.005 = 0.2106 of all draws.
@@ -121,7 +118,7 @@ Public Class Form3
         TransColor = RuneImg.GetPixel(1, 1) 'ビットマップの透過色を取り出す
         RuneImg.MakeTransparent(TransColor) '取り出した透過色を背景色を透過色として設定
         If PctRunes.Image IsNot Nothing Then PctRunes.Image.Dispose()
-        PctRunes.Image = CType(RuneImg, Image) '画像のセット
+        PctRunes.Image = RuneImg '画像のセット
     End Sub
 
     ''' <summary>

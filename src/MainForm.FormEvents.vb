@@ -119,10 +119,8 @@ Partial Public Class MainForm
 
     Private Sub MenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
 
-        Dim strCopy As String
-        strCopy = RTxtModBody.SelectedText
         ' Passing True asks the clipboard to keep the text after this application exits.
-        Clipboard.SetDataObject(strCopy, True)
+        Clipboard.SetDataObject(RTxtModBody.SelectedText, True)
 
     End Sub
 
@@ -461,7 +459,6 @@ Partial Public Class MainForm
     Private Sub ListView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.DoubleClick
         Dim frmDetail As New Form2
         Dim intIndex As Integer
-        Dim osInfo As OperatingSystem = Environment.OSVersion
         Dim strName As String = ListView1.FocusedItem.Text
         Dim strSocket As String
         Dim dblOpacity As Double
@@ -514,7 +511,7 @@ Partial Public Class MainForm
         ' The opacity ramp runs only when the platform is Win32NT and the major version is 5. It
         ' steps from 0 to 1 by 0.02, which is about 50 assignments, all made inside this handler
         ' after Show.
-        If Environment.OSVersion.Platform = PlatformID.Win32NT AndAlso osInfo.Version.Major = 5 Then
+        If Environment.OSVersion.Platform = PlatformID.Win32NT AndAlso Environment.OSVersion.Version.Major = 5 Then
             For dblOpacity = 0 To 1 Step 0.02
                 frmDetail.Opacity = dblOpacity
             Next

@@ -5,11 +5,9 @@ Partial Public Class MainForm
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim reader As New XmlSerializer(GetType(SaveObject))
-        Dim tp As SaveObject
         Using file As New FileStream(Application.StartupPath + "\data\app.conf", FileMode.Open)
-            tp = CType(reader.Deserialize(file), SaveObject)
+            o = CType(reader.Deserialize(file), SaveObject)
         End Using
-        o = tp
         Dim str() As String
         ' The saved font text is comma-separated, and the value is whatever follows the first "="
         ' in each part. For example, "Name=Arial" has length 10 and "=" at position 5, so Right
@@ -175,7 +173,6 @@ Partial Public Class MainForm
         Dim TmpModsT() As Integer
         Dim TmpModP() As String
         Dim TmpModPT() As String
-        Dim TmpModT() As Integer
         ' FileGet numbers records from 1, while every per-record array is indexed from 0. That is
         ' why each record i is stored at i - 1.
         For i = 1 To RecordNum
@@ -283,7 +280,6 @@ Partial Public Class MainForm
             End If
             TmpModP = Nothing
             TmpModPT = Nothing
-            TmpModT = Nothing
 
             ' Only codes 1 to 5 are mapped. Any other code leaves this record's RWver entry unset.
             Select Case b(i - 1).RWVers

@@ -318,12 +318,10 @@ Partial Public Class MainForm
 
     Sub CheckVer()
         Dim i As Int32
-        Dim tmp As String
         For i = 0 To MaxRecord - 1
-            tmp = RWver(i)
             ' Each patch string maps to a fixed row of ClstPacth, from 0 for "1.09" to 4 for
             ' "1.11"; a version not listed here keeps whatever RWChkList(6, i) held before.
-            Select Case tmp
+            Select Case RWver(i)
                 Case "1.09"
                     If FrmSeting.ClstPacth.GetItemChecked(0) Then
                         RWChkList(6, i) = True

@@ -303,13 +303,6 @@ Module Module1
         Dim JBaseBool(4) As Boolean
         Dim i As Integer
         Dim j As Integer
-        Dim k As Integer
-        Dim t1 As Boolean
-        Dim t2 As Boolean
-        Dim t3 As Boolean
-        Dim t4 As Boolean
-        Dim t5 As Boolean
-        Dim t6 As Boolean
 
         For i = 0 To MaxRecord - 1
             ' These socket limits must match the per-socket highlighting of group codes in
@@ -504,30 +497,24 @@ Module Module1
                     ' to 16). 27 is the ChkMele rows without row 9. 28 is rows 2 to 4, 29 is rows
                     ' 14 to 16, 30 is rows 18 to 21 and 31 is rows 22 to 24.
                     Case 26
-                        t1 = BaseBool(0, i) Or BaseBool(1, i) Or BaseBool(2, i) Or BaseBool(3, i) _
+                        JBaseBool(j) = BaseBool(0, i) Or BaseBool(1, i) Or BaseBool(2, i) Or BaseBool(3, i) _
                         Or BaseBool(4, i) Or BaseBool(5, i) Or BaseBool(6, i) Or BaseBool(7, i) _
                         Or BaseBool(8, i) Or BaseBool(9, i) Or BaseBool(10, i) Or BaseBool(11, i) _
                         Or BaseBool(12, i) Or BaseBool(13, i) Or BaseBool(14, i) Or BaseBool(15, i) _
                         Or BaseBool(16, i)
-                        If t1 = True Then JBaseBool(j) = True Else JBaseBool(j) = False
                     Case 27
-                        t2 = BaseBool(0, i) Or BaseBool(1, i) Or BaseBool(2, i) Or BaseBool(3, i) _
+                        JBaseBool(j) = BaseBool(0, i) Or BaseBool(1, i) Or BaseBool(2, i) Or BaseBool(3, i) _
                         Or BaseBool(4, i) Or BaseBool(5, i) Or BaseBool(6, i) Or BaseBool(7, i) _
                         Or BaseBool(8, i) Or BaseBool(10, i) Or BaseBool(11, i) Or BaseBool(12, i) _
                         Or BaseBool(13, i)
-                        If t2 = True Then JBaseBool(j) = True Else JBaseBool(j) = False
                     Case 28
-                        t3 = BaseBool(2, i) Or BaseBool(3, i) Or BaseBool(4, i)
-                        If t3 = True Then JBaseBool(j) = True Else JBaseBool(j) = False
+                        JBaseBool(j) = BaseBool(2, i) Or BaseBool(3, i) Or BaseBool(4, i)
                     Case 29
-                        t4 = BaseBool(14, i) Or BaseBool(15, i) Or BaseBool(16, i)
-                        If t4 = True Then JBaseBool(j) = True Else JBaseBool(j) = False
+                        JBaseBool(j) = BaseBool(14, i) Or BaseBool(15, i) Or BaseBool(16, i)
                     Case 30
-                        t5 = BaseBool(18, i) Or BaseBool(19, i) Or BaseBool(20, i) Or BaseBool(21, i)
-                        If t5 = True Then JBaseBool(j) = True Else JBaseBool(j) = False
+                        JBaseBool(j) = BaseBool(18, i) Or BaseBool(19, i) Or BaseBool(20, i) Or BaseBool(21, i)
                     Case 31
-                        t6 = BaseBool(22, i) Or BaseBool(23, i) Or BaseBool(24, i)
-                        If t6 = True Then JBaseBool(j) = True Else JBaseBool(j) = False
+                        JBaseBool(j) = BaseBool(22, i) Or BaseBool(23, i) Or BaseBool(24, i)
                 End Select
             Next j
 
