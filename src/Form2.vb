@@ -1,5 +1,5 @@
 Public Class Form2
-    Private Xcount As Boolean = False
+    Private Faded As Boolean = False
 
     Public Sub New()
         MyBase.New()
@@ -28,14 +28,14 @@ Public Class Form2
     Private Sub Form2_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         'OSにあったエフェクト
         Dim i As Double
-        ' Xcount records that the fade has run, so a later Closing does not repeat it.
-        If Xcount = False Then
+        ' Faded records that the fade has run, so a later Closing does not repeat it.
+        If Faded = False Then
             If Environment.OSVersion.Platform = PlatformID.Win32NT Then
                 If Environment.OSVersion.Version.Major = 5 Then
                     For i = 1 To 0 Step -0.02
                         Opacity = i
                     Next
-                    Xcount = True
+                    Faded = True
                 End If
             End If
         End If

@@ -44,10 +44,10 @@ Public Class ListViewItemComparer
         End Set
     End Property
 
-    Public Sub New(ByVal col As Integer, ByVal ord As SortOrder, ByVal sore As Boolean)
+    Public Sub New(ByVal col As Integer, ByVal ord As SortOrder, ByVal sortEnable As Boolean)
         Me._column = col
         Me._order = ord
-        Me._SortEnable = sore
+        Me._SortEnable = sortEnable
     End Sub
 
     Public Sub New()

@@ -419,7 +419,7 @@ Partial Public Class MainForm
 
         ' Only the "Japanese" and "English" values set strSocket. For any other value it stays
         ' Nothing, which VB's & joins as an empty string.
-        Select Case o.Lang
+        Select Case AppConf.Lang
             Case "Japanese"
                 strSocket = " ソケット  "
             Case "English"
@@ -469,7 +469,7 @@ Partial Public Class MainForm
             End If
         Next
 
-        Select Case o.Lang
+        Select Case AppConf.Lang
             Case "Japanese"
                 strSocket = " ソケット  "
             Case "English"

@@ -6,21 +6,21 @@ Partial Public Class MainForm
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim reader As New XmlSerializer(GetType(SaveObject))
         Using file As New FileStream(Application.StartupPath + "\data\app.conf", FileMode.Open)
-            o = CType(reader.Deserialize(file), SaveObject)
+            AppConf = CType(reader.Deserialize(file), SaveObject)
         End Using
         Dim str() As String
         ' The saved font text is comma-separated, and the value is whatever follows the first "="
         ' in each part. For example, "Name=Arial" has length 10 and "=" at position 5, so Right
         ' keeps "Arial". The size text is converted to a number when passed to Font.
-        str = Split(o.myFont, ",")
+        str = Split(AppConf.myFont, ",")
         Dim myName = Strings.Right(str(0), str(0).Length - InStr(str(0), "="))
         Dim mySize = Strings.Right(str(1), str(1).Length - InStr(str(1), "="))
         myFont = New Font(myName, mySize)
         RTxtModBody.Font = myFont
-        FrmSeting.LstLang.SelectedItem = o.Lang
-        For k As Integer = 0 To o.Pacth.Length - 1
+        FrmSeting.LstLang.SelectedItem = AppConf.Lang
+        For k As Integer = 0 To AppConf.Pacth.Length - 1
             ' Each saved value is an item index into ClstPacth and must be within its item count.
-            FrmSeting.ClstPacth.SetItemChecked(o.Pacth(k), True)
+            FrmSeting.ClstPacth.SetItemChecked(AppConf.Pacth(k), True)
         Next
         AddHandler ListView1.ColumnClick, AddressOf ListView1_ColumnClick
         listViewItemSorter = New ListViewItemComparer
@@ -139,11 +139,11 @@ Partial Public Class MainForm
         TxtMax = TxtModLvlMax
         TabMain = TabControl1
         TabBdy = TaBody
-        Grp1 = GrpRune
-        Grp2 = GrpMele
-        Grp3 = GrpMissile
-        Grp4 = GrpArmor
-        Tb2 = TabPage2
+        RuneGrp = GrpRune
+        MeleGrp = GrpMele
+        MissileGrp = GrpMissile
+        ArmorGrp = GrpArmor
+        BaseTab = TabPage2
         Br = DrawBrush
         Dim iFileHandle As Integer
 
@@ -166,7 +166,7 @@ Partial Public Class MainForm
 
         Dim i, j As Integer
         Dim TmpRune() As String
-        Dim TmpRuniT() As Integer
+        Dim TmpRuneT() As Integer
         Dim TmpBase() As String
         Dim TmpBaseT() As Integer
         Dim TmpMods() As String
@@ -184,25 +184,25 @@ Partial Public Class MainForm
             ' shorter lists are padded with 0. For example, "3,7" becomes 3,7,0,0,0,0. The field
             ' must hold at least one number for CInt to succeed.
             TmpRune = Split(RTrim(b(i - 1).RWRunes), ",")
-            ReDim TmpRuniT(UBound(TmpRune))
+            ReDim TmpRuneT(UBound(TmpRune))
             For j = 0 To UBound(TmpRune)
-                TmpRuniT(j) = CInt(TmpRune(j))
+                TmpRuneT(j) = CInt(TmpRune(j))
 
             Next j
             If UBound(TmpRune) < 5 Then
-                For j = 0 To UBound(TmpRuniT)
-                    RWRune(j, i - 1) = TmpRuniT(j)
+                For j = 0 To UBound(TmpRuneT)
+                    RWRune(j, i - 1) = TmpRuneT(j)
                 Next
-                For j = UBound(TmpRuniT) + 1 To 5
+                For j = UBound(TmpRuneT) + 1 To 5
                     RWRune(j, i - 1) = 0
                 Next
             Else
                 For j = 0 To 5
-                    RWRune(j, i - 1) = TmpRuniT(j)
+                    RWRune(j, i - 1) = TmpRuneT(j)
                 Next
             End If
             TmpRune = Nothing
-            TmpRuniT = Nothing
+            TmpRuneT = Nothing
 
             RWSocket(i - 1) = CInt(b(i - 1).RWSockets)
 
@@ -321,7 +321,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub CmbRune_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbRune.SelectedIndexChanged
         Dim i, j As Integer
-        Dim tmptxt(5) As Integer
+        Dim intRune(5) As Integer
         For i = 0 To 32
             Chkrune(i).Checked = False
         Next i
@@ -331,9 +331,9 @@ Partial Public Class MainForm
         Next i
         For j = 0 To MaxRecord - 1
             For i = 0 To 5
-                tmptxt(i) = RWRune(i, j)
+                intRune(i) = RWRune(i, j)
             Next i
-            RWChkList(0, j) = RuneCheck(tmptxt)
+            RWChkList(0, j) = RuneCheck(intRune)
         Next j
 
         listViewItemSorter.SortEnable = False

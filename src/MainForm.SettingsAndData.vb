@@ -202,12 +202,12 @@ Partial Public Class MainForm
             Me.myFont = Me.FontDialog1.Font
             ' The font is kept as its ToString text because only that string goes into the
             ' settings file.
-            Me.o.myFont = Me.FontDialog1.Font.ToString
+            Me.AppConf.myFont = Me.FontDialog1.Font.ToString
             Dim mySerializer As New XmlSerializer(GetType(SaveObject))
             ' FileMode.Create empties any existing file, so the whole SaveObject, not just the
             ' font, is written again each time.
             Dim myStream As New FileStream(Application.StartupPath & "\data\app.conf", FileMode.Create)
-            mySerializer.Serialize(myStream, o)
+            mySerializer.Serialize(myStream, AppConf)
             myStream.Close()
         End If
     End Sub
@@ -217,26 +217,26 @@ Partial Public Class MainForm
         Dim tmpLang As String
         ' The old language is kept so that the data files are reloaded only when the language
         ' actually changes.
-        tmpLang = o.Lang
+        tmpLang = AppConf.Lang
         If FrmSeting.ShowDialog = Windows.Forms.DialogResult.OK Then
-            o.Lang = FrmSeting.LstLang.SelectedItem
+            AppConf.Lang = FrmSeting.LstLang.SelectedItem
 
             Dim i As Int32
             ' With no patch checked this gives an empty array of length 0; Pacth holds the checked
             ' row numbers that CheckVer reads as patch positions.
-            ReDim o.Pacth(FrmSeting.ClstPacth.CheckedIndices.Count - 1)
+            ReDim AppConf.Pacth(FrmSeting.ClstPacth.CheckedIndices.Count - 1)
             For i = 0 To FrmSeting.ClstPacth.CheckedIndices.Count - 1
-                o.Pacth(i) = FrmSeting.ClstPacth.CheckedIndices(i)
+                AppConf.Pacth(i) = FrmSeting.ClstPacth.CheckedIndices(i)
             Next
 
             Dim mySerializer As New XmlSerializer(GetType(SaveObject))
             Dim myStream As New FileStream(Application.StartupPath & "\data\app.conf", FileMode.Create)
-            mySerializer.Serialize(myStream, o)
+            mySerializer.Serialize(myStream, AppConf)
             myStream.Close()
 
             ' LoadData runs before CheckVer and AddListView so the list is rebuilt from the text
             ' of the new language.
-            If tmpLang <> o.Lang Then LoadData()
+            If tmpLang <> AppConf.Lang Then LoadData()
             CheckVer()
             listViewItemSorter.SortEnable = False
             AddListView()
@@ -282,7 +282,7 @@ Partial Public Class MainForm
 
     Private Sub LoadData()
         Dim c As Int32, f As String, i As Int32
-        f = Application.StartupPath & "\data\" & o.Lang
+        f = Application.StartupPath & "\data\" & AppConf.Lang
         c = FreeFile()
 
         ' Each record is a fixed 480 bytes and FileGet numbers records from 1, so record i goes

@@ -188,7 +188,7 @@ Partial Public Class MainForm
     ''' is assigned.
     ''' </summary>
     Private listViewItemSorter As ListViewItemComparer
-    Public o As SaveObject
+    Public AppConf As SaveObject
     Public myFont As Font
 
 End Class

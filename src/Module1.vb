@@ -67,10 +67,10 @@ Module Module1
     Public TabBdy As TabControl
     Public TabMain As TabControl
 
-    Public Grp1 As GroupBox
-    Public Grp2 As GroupBox
-    Public Grp3 As GroupBox
-    Public Grp4 As GroupBox
+    Public RuneGrp As GroupBox
+    Public MeleGrp As GroupBox
+    Public MissileGrp As GroupBox
+    Public ArmorGrp As GroupBox
     Public Br As Brush
     ''' <summary>
     ''' These are upper bounds, so Chkrune holds 33 boxes, one for each rune code 1 to 33.
@@ -87,7 +87,7 @@ Module Module1
     Public TxtModFM(3) As TextBox
     Public PaintFlag As Integer = 0
 
-    Public Tb2 As TabPage
+    Public BaseTab As TabPage
 
     Public _tabPageManager As TabPageManager
 
@@ -1109,10 +1109,10 @@ ModC4:
         Select Case TabMain.SelectedIndex
             Case 0
                 Pen1 = New Pen(Color.RoyalBlue, 2)
-                g1 = Grp1.CreateGraphics()
+                g1 = RuneGrp.CreateGraphics()
                 pos1.X = 10
                 pos1.Y = 10
-                g1.FillRectangle(Br, pos1.X, pos1.Y, Grp1.Width - 15, Grp1.Height - 15)
+                g1.FillRectangle(Br, pos1.X, pos1.Y, RuneGrp.Width - 15, RuneGrp.Height - 15)
 
                 If RbodyTxtBox.Text <> "" Then
                     For i As Integer = 0 To 5
@@ -1145,16 +1145,16 @@ ModC4:
                 Pen1.Dispose()
             Case 1
                 Pen1 = New Pen(Color.IndianRed, 2)
-                Dim g2 As Graphics = Grp2.CreateGraphics()
-                Dim g3 As Graphics = Grp3.CreateGraphics()
-                Dim g4 As Graphics = Grp4.CreateGraphics()
+                Dim g2 As Graphics = MeleGrp.CreateGraphics()
+                Dim g3 As Graphics = MissileGrp.CreateGraphics()
+                Dim g4 As Graphics = ArmorGrp.CreateGraphics()
 
-                Dim gT As Graphics = Tb2.CreateGraphics()
+                Dim gT As Graphics = BaseTab.CreateGraphics()
 
-                g2.FillRectangle(Br, 10, 10, Grp2.Width - 15, Grp2.Height - 15)
-                g3.FillRectangle(Br, 10, 10, Grp3.Width - 15, Grp3.Height - 15)
-                g4.FillRectangle(Br, 10, 10, Grp4.Width - 15, Grp4.Height - 15)
-                ' ChkMele(13) sits on Tb2 rather than in a group box, so its area is wiped
+                g2.FillRectangle(Br, 10, 10, MeleGrp.Width - 15, MeleGrp.Height - 15)
+                g3.FillRectangle(Br, 10, 10, MissileGrp.Width - 15, MissileGrp.Height - 15)
+                g4.FillRectangle(Br, 10, 10, ArmorGrp.Width - 15, ArmorGrp.Height - 15)
+                ' ChkMele(13) sits on BaseTab rather than in a group box, so its area is wiped
                 ' separately. With a 2 px pen, the outline covers Left - 4 to Left + Width + 2.
                 ' This fill spans exactly that range, and the same holds vertically.
                 gT.FillRectangle(Br, ChkMele(13).Left - 4, ChkMele(13).Top - 2, ChkMele(13).Width + 6, ChkMele(13).Height + 4)
@@ -1162,7 +1162,7 @@ ModC4:
                 If RbodyTxtBox.Text <> "" Then
                     For i As Integer = 0 To 4
                         ' Base codes map to boxes as in BaseCheck: 1 to 9 to ChkMele(0) to
-                        ' ChkMele(8), 10 to ChkMele(13) on Tb2, 11 to 14 to ChkMele(9) to
+                        ' ChkMele(8), 10 to ChkMele(13) on BaseTab, 11 to 14 to ChkMele(9) to
                         ' ChkMele(12), 15 to 17 to ChkMissile, and 18 to 25 to ChkGear.
                         Select Case RWBase(i, RWIndex)
                             Case 0

@@ -6,11 +6,11 @@ Public Class TabPageManager
     Private _tabControl As TabControl
     Private _tabPages() As TabPage
 
-    Public Sub New(ByVal crl As TabControl)
-        _tabControl = crl
-        ReDim _tabPages(crl.TabPages.Count - 1)
+    Public Sub New(ByVal tabControl As TabControl)
+        _tabControl = tabControl
+        ReDim _tabPages(tabControl.TabPages.Count - 1)
         For i As Integer = 0 To _tabPages.Length - 1
-            _tabPages(i) = crl.TabPages(i)
+            _tabPages(i) = tabControl.TabPages(i)
         Next
     End Sub
 
