@@ -1,10 +1,10 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents TxtFcr20 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtFcr30 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtFcr40 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtFcr50 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuFcr20 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuFcr30 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuFcr40 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuFcr50 As System.Windows.Forms.MenuItem
     Friend WithEvents CmbModEleDam As System.Windows.Forms.ComboBox
     Friend WithEvents CmbModEResi As System.Windows.Forms.ComboBox
     Friend WithEvents CmbModEleDamUp As System.Windows.Forms.ComboBox
@@ -20,11 +20,11 @@ Partial Public Class MainForm
     Friend WithEvents LblModMf As System.Windows.Forms.Label
     Friend WithEvents TxtModMf As System.Windows.Forms.TextBox
     Friend WithEvents ContextMf As System.Windows.Forms.ContextMenu
-    Friend WithEvents TxtMf20 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtMf40 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtMf60 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtMf80 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtMf100 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuMf20 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuMf40 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuMf60 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuMf80 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuMf100 As System.Windows.Forms.MenuItem
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents MenuExit As System.Windows.Forms.MenuItem
     Friend WithEvents BtnRuneExr As System.Windows.Forms.Button

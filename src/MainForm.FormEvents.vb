@@ -172,30 +172,30 @@ Partial Public Class MainForm
     ''' The clicked item's own Text becomes the box's value. That change raises TextChanged, which
     ''' refilters through ChkModEDam_Click whenever ChkModMain is checked.
     ''' </summary>
-    Private Sub TxtIas20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtIas20.Click
+    Private Sub TxtIas20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuIas20.Click
         ' If focus is not on a TextBox, the click does nothing.
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtIas20.Text
+            CType(ActiveControl, TextBox).Text = MenuIas20.Text
         End If
     End Sub
-    Private Sub TxtIas30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtIas30.Click
+    Private Sub TxtIas30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuIas30.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtIas30.Text
+            CType(ActiveControl, TextBox).Text = MenuIas30.Text
         End If
     End Sub
-    Private Sub TxtIas40_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtIas40.Click
+    Private Sub TxtIas40_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuIas40.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtIas40.Text
+            CType(ActiveControl, TextBox).Text = MenuIas40.Text
         End If
     End Sub
-    Private Sub TxtIas50_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtIas50.Click
+    Private Sub TxtIas50_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuIas50.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtIas50.Text
+            CType(ActiveControl, TextBox).Text = MenuIas50.Text
         End If
     End Sub
-    Private Sub TxtIas60_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtIas60.Click
+    Private Sub TxtIas60_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuIas60.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtIas60.Text
+            CType(ActiveControl, TextBox).Text = MenuIas60.Text
         End If
     End Sub
 #End Region
@@ -203,29 +203,29 @@ Partial Public Class MainForm
     Private Sub ContextMf_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextMf.Popup
         TxtModMf.Focus()
     End Sub
-    Private Sub TxtMf20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtMf20.Click
+    Private Sub TxtMf20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuMf20.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtMf20.Text
+            CType(ActiveControl, TextBox).Text = MenuMf20.Text
         End If
     End Sub
-    Private Sub TxtMf40_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtMf40.Click
+    Private Sub TxtMf40_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuMf40.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtMf40.Text
+            CType(ActiveControl, TextBox).Text = MenuMf40.Text
         End If
     End Sub
-    Private Sub TxtMf60_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtMf60.Click
+    Private Sub TxtMf60_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuMf60.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtMf60.Text
+            CType(ActiveControl, TextBox).Text = MenuMf60.Text
         End If
     End Sub
-    Private Sub TxtMf80_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtMf80.Click
+    Private Sub TxtMf80_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuMf80.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtMf80.Text
+            CType(ActiveControl, TextBox).Text = MenuMf80.Text
         End If
     End Sub
-    Private Sub TxtMf100_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtMf100.Click
+    Private Sub TxtMf100_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuMf100.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtMf100.Text
+            CType(ActiveControl, TextBox).Text = MenuMf100.Text
         End If
     End Sub
 #End Region
@@ -234,34 +234,34 @@ Partial Public Class MainForm
     Private Sub ContxtEDam_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContxtEDam.Popup
         TxtModEDam.Focus()
     End Sub
-    Private Sub TxtEd150_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEd150.Click
+    Private Sub TxtEd150_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEd150.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEd150.Text
+            CType(ActiveControl, TextBox).Text = MenuEd150.Text
         End If
     End Sub
-    Private Sub TxtEd200_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEd200.Click
+    Private Sub TxtEd200_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEd200.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEd200.Text
+            CType(ActiveControl, TextBox).Text = MenuEd200.Text
         End If
     End Sub
-    Private Sub TxtEd250_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEd250.Click
+    Private Sub TxtEd250_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEd250.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEd250.Text
+            CType(ActiveControl, TextBox).Text = MenuEd250.Text
         End If
     End Sub
-    Private Sub TxtEd300_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEd300.Click
+    Private Sub TxtEd300_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEd300.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEd300.Text
+            CType(ActiveControl, TextBox).Text = MenuEd300.Text
         End If
     End Sub
-    Private Sub TxtEd350_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEd350.Click
+    Private Sub TxtEd350_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEd350.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEd350.Text
+            CType(ActiveControl, TextBox).Text = MenuEd350.Text
         End If
     End Sub
-    Private Sub TxtEd400_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEd400.Click
+    Private Sub TxtEd400_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEd400.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEd400.Text
+            CType(ActiveControl, TextBox).Text = MenuEd400.Text
         End If
     End Sub
 #End Region
@@ -269,29 +269,29 @@ Partial Public Class MainForm
     Private Sub ContextEleDam_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextEleDam.Popup
         TxtModEleDam.Focus()
     End Sub
-    Private Sub TxtEledam200_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEledam200.Click
+    Private Sub TxtEledam200_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEledam200.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEledam200.Text
+            CType(ActiveControl, TextBox).Text = MenuEledam200.Text
         End If
     End Sub
-    Private Sub TxtEledam400_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEledam400.Click
+    Private Sub TxtEledam400_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEledam400.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEledam400.Text
+            CType(ActiveControl, TextBox).Text = MenuEledam400.Text
         End If
     End Sub
-    Private Sub TxtEledam600_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEledam600.Click
+    Private Sub TxtEledam600_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEledam600.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEledam600.Text
+            CType(ActiveControl, TextBox).Text = MenuEledam600.Text
         End If
     End Sub
-    Private Sub TxtEledam800_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEledam800.Click
+    Private Sub TxtEledam800_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEledam800.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEledam800.Text
+            CType(ActiveControl, TextBox).Text = MenuEledam800.Text
         End If
     End Sub
-    Private Sub TxtEledam1000_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEledam1000.Click
+    Private Sub TxtEledam1000_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEledam1000.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEledam1000.Text
+            CType(ActiveControl, TextBox).Text = MenuEledam1000.Text
         End If
     End Sub
 #End Region
@@ -299,24 +299,24 @@ Partial Public Class MainForm
     Private Sub ContextEDef_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextEDef.Popup
         TxtModEDef.Focus()
     End Sub
-    Private Sub TxtEdef100_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEdef100.Click
+    Private Sub TxtEdef100_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEdef100.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEdef100.Text
+            CType(ActiveControl, TextBox).Text = MenuEdef100.Text
         End If
     End Sub
-    Private Sub TxtEdef150_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEdef150.Click
+    Private Sub TxtEdef150_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEdef150.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEdef150.Text
+            CType(ActiveControl, TextBox).Text = MenuEdef150.Text
         End If
     End Sub
-    Private Sub TxtEdef200_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEdef200.Click
+    Private Sub TxtEdef200_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEdef200.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEdef200.Text
+            CType(ActiveControl, TextBox).Text = MenuEdef200.Text
         End If
     End Sub
-    Private Sub TxtEdef250_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEdef250.Click
+    Private Sub TxtEdef250_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEdef250.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtEdef250.Text
+            CType(ActiveControl, TextBox).Text = MenuEdef250.Text
         End If
     End Sub
 #End Region
@@ -324,34 +324,34 @@ Partial Public Class MainForm
     Private Sub ContextResi_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextResi.Popup
         TxtModResi.Focus()
     End Sub
-    Private Sub TxtResi50_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtResi50.Click
+    Private Sub TxtResi50_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuResi50.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtResi50.Text
+            CType(ActiveControl, TextBox).Text = MenuResi50.Text
         End If
     End Sub
-    Private Sub TxtResi100_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtResi100.Click
+    Private Sub TxtResi100_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuResi100.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtResi100.Text
+            CType(ActiveControl, TextBox).Text = MenuResi100.Text
         End If
     End Sub
-    Private Sub TxtResi150_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtResi150.Click
+    Private Sub TxtResi150_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuResi150.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtResi150.Text
+            CType(ActiveControl, TextBox).Text = MenuResi150.Text
         End If
     End Sub
-    Private Sub TxtResi200_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtResi200.Click
+    Private Sub TxtResi200_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuResi200.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtResi200.Text
+            CType(ActiveControl, TextBox).Text = MenuResi200.Text
         End If
     End Sub
-    Private Sub TxtResi250_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtResi250.Click
+    Private Sub TxtResi250_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuResi250.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtResi250.Text
+            CType(ActiveControl, TextBox).Text = MenuResi250.Text
         End If
     End Sub
-    Private Sub TxtResi300_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtResi300.Click
+    Private Sub TxtResi300_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuResi300.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtResi300.Text
+            CType(ActiveControl, TextBox).Text = MenuResi300.Text
         End If
     End Sub
 #End Region
@@ -359,29 +359,29 @@ Partial Public Class MainForm
     Private Sub ContexFcr_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContexFcr.Popup
         TxtModFcr.Focus()
     End Sub
-    Private Sub TxtFcr10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtFcr10.Click
+    Private Sub TxtFcr10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuFcr10.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtFcr10.Text
+            CType(ActiveControl, TextBox).Text = MenuFcr10.Text
         End If
     End Sub
-    Private Sub TxtFcr20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtFcr20.Click
+    Private Sub TxtFcr20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuFcr20.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtFcr20.Text
+            CType(ActiveControl, TextBox).Text = MenuFcr20.Text
         End If
     End Sub
-    Private Sub TxtFcr30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtFcr30.Click
+    Private Sub TxtFcr30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuFcr30.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtFcr30.Text
+            CType(ActiveControl, TextBox).Text = MenuFcr30.Text
         End If
     End Sub
-    Private Sub TxtFcr40_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtFcr40.Click
+    Private Sub TxtFcr40_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuFcr40.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtFcr40.Text
+            CType(ActiveControl, TextBox).Text = MenuFcr40.Text
         End If
     End Sub
-    Private Sub TxtFcr50_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtFcr50.Click
+    Private Sub TxtFcr50_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuFcr50.Click
         If TypeOf ActiveControl Is TextBox Then
-            CType(ActiveControl, TextBox).Text = TxtFcr50.Text
+            CType(ActiveControl, TextBox).Text = MenuFcr50.Text
         End If
     End Sub
 #End Region

@@ -106,11 +106,11 @@ Partial Public Class MainForm
         Me.LblModMf = New System.Windows.Forms.Label()
         Me.TxtModMf = New System.Windows.Forms.TextBox()
         Me.ContextMf = New System.Windows.Forms.ContextMenu()
-        Me.TxtMf20 = New System.Windows.Forms.MenuItem()
-        Me.TxtMf40 = New System.Windows.Forms.MenuItem()
-        Me.TxtMf60 = New System.Windows.Forms.MenuItem()
-        Me.TxtMf80 = New System.Windows.Forms.MenuItem()
-        Me.TxtMf100 = New System.Windows.Forms.MenuItem()
+        Me.MenuMf20 = New System.Windows.Forms.MenuItem()
+        Me.MenuMf40 = New System.Windows.Forms.MenuItem()
+        Me.MenuMf60 = New System.Windows.Forms.MenuItem()
+        Me.MenuMf80 = New System.Windows.Forms.MenuItem()
+        Me.MenuMf100 = New System.Windows.Forms.MenuItem()
         Me.CmbModEleDamUp = New System.Windows.Forms.ComboBox()
         Me.CmbModEResi = New System.Windows.Forms.ComboBox()
         Me.CmbModResi = New System.Windows.Forms.ComboBox()
@@ -120,11 +120,11 @@ Partial Public Class MainForm
         Me.LblModEleDam = New System.Windows.Forms.Label()
         Me.TxtModEleDam = New System.Windows.Forms.TextBox()
         Me.ContextEleDam = New System.Windows.Forms.ContextMenu()
-        Me.TxtEledam200 = New System.Windows.Forms.MenuItem()
-        Me.TxtEledam400 = New System.Windows.Forms.MenuItem()
-        Me.TxtEledam600 = New System.Windows.Forms.MenuItem()
-        Me.TxtEledam800 = New System.Windows.Forms.MenuItem()
-        Me.TxtEledam1000 = New System.Windows.Forms.MenuItem()
+        Me.MenuEledam200 = New System.Windows.Forms.MenuItem()
+        Me.MenuEledam400 = New System.Windows.Forms.MenuItem()
+        Me.MenuEledam600 = New System.Windows.Forms.MenuItem()
+        Me.MenuEledam800 = New System.Windows.Forms.MenuItem()
+        Me.MenuEledam1000 = New System.Windows.Forms.MenuItem()
         Me.LblModFcr = New System.Windows.Forms.Label()
         Me.LblModResi = New System.Windows.Forms.Label()
         Me.LblModEDef = New System.Windows.Forms.Label()
@@ -132,40 +132,40 @@ Partial Public Class MainForm
         Me.LblModEDam = New System.Windows.Forms.Label()
         Me.TxtModFcr = New System.Windows.Forms.TextBox()
         Me.ContexFcr = New System.Windows.Forms.ContextMenu()
-        Me.TxtFcr10 = New System.Windows.Forms.MenuItem()
-        Me.TxtFcr20 = New System.Windows.Forms.MenuItem()
-        Me.TxtFcr30 = New System.Windows.Forms.MenuItem()
-        Me.TxtFcr40 = New System.Windows.Forms.MenuItem()
-        Me.TxtFcr50 = New System.Windows.Forms.MenuItem()
+        Me.MenuFcr10 = New System.Windows.Forms.MenuItem()
+        Me.MenuFcr20 = New System.Windows.Forms.MenuItem()
+        Me.MenuFcr30 = New System.Windows.Forms.MenuItem()
+        Me.MenuFcr40 = New System.Windows.Forms.MenuItem()
+        Me.MenuFcr50 = New System.Windows.Forms.MenuItem()
         Me.TxtModResi = New System.Windows.Forms.TextBox()
         Me.ContextResi = New System.Windows.Forms.ContextMenu()
-        Me.TxtResi50 = New System.Windows.Forms.MenuItem()
-        Me.TxtResi100 = New System.Windows.Forms.MenuItem()
-        Me.TxtResi150 = New System.Windows.Forms.MenuItem()
-        Me.TxtResi200 = New System.Windows.Forms.MenuItem()
-        Me.TxtResi250 = New System.Windows.Forms.MenuItem()
-        Me.TxtResi300 = New System.Windows.Forms.MenuItem()
+        Me.MenuResi50 = New System.Windows.Forms.MenuItem()
+        Me.MenuResi100 = New System.Windows.Forms.MenuItem()
+        Me.MenuResi150 = New System.Windows.Forms.MenuItem()
+        Me.MenuResi200 = New System.Windows.Forms.MenuItem()
+        Me.MenuResi250 = New System.Windows.Forms.MenuItem()
+        Me.MenuResi300 = New System.Windows.Forms.MenuItem()
         Me.TxtModEDef = New System.Windows.Forms.TextBox()
         Me.ContextEDef = New System.Windows.Forms.ContextMenu()
-        Me.TxtEdef100 = New System.Windows.Forms.MenuItem()
-        Me.TxtEdef150 = New System.Windows.Forms.MenuItem()
-        Me.TxtEdef200 = New System.Windows.Forms.MenuItem()
-        Me.TxtEdef250 = New System.Windows.Forms.MenuItem()
+        Me.MenuEdef100 = New System.Windows.Forms.MenuItem()
+        Me.MenuEdef150 = New System.Windows.Forms.MenuItem()
+        Me.MenuEdef200 = New System.Windows.Forms.MenuItem()
+        Me.MenuEdef250 = New System.Windows.Forms.MenuItem()
         Me.TxtModIas = New System.Windows.Forms.TextBox()
         Me.ContextIas = New System.Windows.Forms.ContextMenu()
-        Me.TxtIas20 = New System.Windows.Forms.MenuItem()
-        Me.TxtIas30 = New System.Windows.Forms.MenuItem()
-        Me.TxtIas40 = New System.Windows.Forms.MenuItem()
-        Me.TxtIas50 = New System.Windows.Forms.MenuItem()
-        Me.TxtIas60 = New System.Windows.Forms.MenuItem()
+        Me.MenuIas20 = New System.Windows.Forms.MenuItem()
+        Me.MenuIas30 = New System.Windows.Forms.MenuItem()
+        Me.MenuIas40 = New System.Windows.Forms.MenuItem()
+        Me.MenuIas50 = New System.Windows.Forms.MenuItem()
+        Me.MenuIas60 = New System.Windows.Forms.MenuItem()
         Me.TxtModEDam = New System.Windows.Forms.TextBox()
         Me.ContxtEDam = New System.Windows.Forms.ContextMenu()
-        Me.TxtEd150 = New System.Windows.Forms.MenuItem()
-        Me.TxtEd200 = New System.Windows.Forms.MenuItem()
-        Me.TxtEd250 = New System.Windows.Forms.MenuItem()
-        Me.TxtEd300 = New System.Windows.Forms.MenuItem()
-        Me.TxtEd350 = New System.Windows.Forms.MenuItem()
-        Me.TxtEd400 = New System.Windows.Forms.MenuItem()
+        Me.MenuEd150 = New System.Windows.Forms.MenuItem()
+        Me.MenuEd200 = New System.Windows.Forms.MenuItem()
+        Me.MenuEd250 = New System.Windows.Forms.MenuItem()
+        Me.MenuEd300 = New System.Windows.Forms.MenuItem()
+        Me.MenuEd350 = New System.Windows.Forms.MenuItem()
+        Me.MenuEd400 = New System.Windows.Forms.MenuItem()
         Me.ChkModEleDam = New System.Windows.Forms.CheckBox()
         Me.ChkModEDam = New System.Windows.Forms.CheckBox()
         Me.ChkModIas = New System.Windows.Forms.CheckBox()
@@ -1289,33 +1289,33 @@ Partial Public Class MainForm
         '
         'ContextMf
         '
-        Me.ContextMf.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.TxtMf20, Me.TxtMf40, Me.TxtMf60, Me.TxtMf80, Me.TxtMf100})
+        Me.ContextMf.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuMf20, Me.MenuMf40, Me.MenuMf60, Me.MenuMf80, Me.MenuMf100})
         Me.ContextMf.RightToLeft = System.Windows.Forms.RightToLeft.No
         '
-        'TxtMf20
+        'MenuMf20
         '
-        Me.TxtMf20.Index = 0
-        Me.TxtMf20.Text = "20"
+        Me.MenuMf20.Index = 0
+        Me.MenuMf20.Text = "20"
         '
-        'TxtMf40
+        'MenuMf40
         '
-        Me.TxtMf40.Index = 1
-        Me.TxtMf40.Text = "40"
+        Me.MenuMf40.Index = 1
+        Me.MenuMf40.Text = "40"
         '
-        'TxtMf60
+        'MenuMf60
         '
-        Me.TxtMf60.Index = 2
-        Me.TxtMf60.Text = "60"
+        Me.MenuMf60.Index = 2
+        Me.MenuMf60.Text = "60"
         '
-        'TxtMf80
+        'MenuMf80
         '
-        Me.TxtMf80.Index = 3
-        Me.TxtMf80.Text = "80"
+        Me.MenuMf80.Index = 3
+        Me.MenuMf80.Text = "80"
         '
-        'TxtMf100
+        'MenuMf100
         '
-        Me.TxtMf100.Index = 4
-        Me.TxtMf100.Text = "100"
+        Me.MenuMf100.Index = 4
+        Me.MenuMf100.Text = "100"
         '
         'CmbModEleDamUp
         '
@@ -1399,33 +1399,33 @@ Partial Public Class MainForm
         '
         'ContextEleDam
         '
-        Me.ContextEleDam.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.TxtEledam200, Me.TxtEledam400, Me.TxtEledam600, Me.TxtEledam800, Me.TxtEledam1000})
+        Me.ContextEleDam.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuEledam200, Me.MenuEledam400, Me.MenuEledam600, Me.MenuEledam800, Me.MenuEledam1000})
         Me.ContextEleDam.RightToLeft = System.Windows.Forms.RightToLeft.No
         '
-        'TxtEledam200
+        'MenuEledam200
         '
-        Me.TxtEledam200.Index = 0
-        Me.TxtEledam200.Text = "200"
+        Me.MenuEledam200.Index = 0
+        Me.MenuEledam200.Text = "200"
         '
-        'TxtEledam400
+        'MenuEledam400
         '
-        Me.TxtEledam400.Index = 1
-        Me.TxtEledam400.Text = "400"
+        Me.MenuEledam400.Index = 1
+        Me.MenuEledam400.Text = "400"
         '
-        'TxtEledam600
+        'MenuEledam600
         '
-        Me.TxtEledam600.Index = 2
-        Me.TxtEledam600.Text = "600"
+        Me.MenuEledam600.Index = 2
+        Me.MenuEledam600.Text = "600"
         '
-        'TxtEledam800
+        'MenuEledam800
         '
-        Me.TxtEledam800.Index = 3
-        Me.TxtEledam800.Text = "800"
+        Me.MenuEledam800.Index = 3
+        Me.MenuEledam800.Text = "800"
         '
-        'TxtEledam1000
+        'MenuEledam1000
         '
-        Me.TxtEledam1000.Index = 4
-        Me.TxtEledam1000.Text = "1000"
+        Me.MenuEledam1000.Index = 4
+        Me.MenuEledam1000.Text = "1000"
         '
         'LblModFcr
         '
@@ -1496,33 +1496,33 @@ Partial Public Class MainForm
         '
         'ContexFcr
         '
-        Me.ContexFcr.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.TxtFcr10, Me.TxtFcr20, Me.TxtFcr30, Me.TxtFcr40, Me.TxtFcr50})
+        Me.ContexFcr.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuFcr10, Me.MenuFcr20, Me.MenuFcr30, Me.MenuFcr40, Me.MenuFcr50})
         Me.ContexFcr.RightToLeft = System.Windows.Forms.RightToLeft.No
         '
-        'TxtFcr10
+        'MenuFcr10
         '
-        Me.TxtFcr10.Index = 0
-        Me.TxtFcr10.Text = "10"
+        Me.MenuFcr10.Index = 0
+        Me.MenuFcr10.Text = "10"
         '
-        'TxtFcr20
+        'MenuFcr20
         '
-        Me.TxtFcr20.Index = 1
-        Me.TxtFcr20.Text = "20"
+        Me.MenuFcr20.Index = 1
+        Me.MenuFcr20.Text = "20"
         '
-        'TxtFcr30
+        'MenuFcr30
         '
-        Me.TxtFcr30.Index = 2
-        Me.TxtFcr30.Text = "30"
+        Me.MenuFcr30.Index = 2
+        Me.MenuFcr30.Text = "30"
         '
-        'TxtFcr40
+        'MenuFcr40
         '
-        Me.TxtFcr40.Index = 3
-        Me.TxtFcr40.Text = "40"
+        Me.MenuFcr40.Index = 3
+        Me.MenuFcr40.Text = "40"
         '
-        'TxtFcr50
+        'MenuFcr50
         '
-        Me.TxtFcr50.Index = 4
-        Me.TxtFcr50.Text = "50"
+        Me.MenuFcr50.Index = 4
+        Me.MenuFcr50.Text = "50"
         '
         'TxtModResi
         '
@@ -1538,38 +1538,38 @@ Partial Public Class MainForm
         '
         'ContextResi
         '
-        Me.ContextResi.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.TxtResi50, Me.TxtResi100, Me.TxtResi150, Me.TxtResi200, Me.TxtResi250, Me.TxtResi300})
+        Me.ContextResi.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuResi50, Me.MenuResi100, Me.MenuResi150, Me.MenuResi200, Me.MenuResi250, Me.MenuResi300})
         Me.ContextResi.RightToLeft = System.Windows.Forms.RightToLeft.No
         '
-        'TxtResi50
+        'MenuResi50
         '
-        Me.TxtResi50.Index = 0
-        Me.TxtResi50.Text = "20"
+        Me.MenuResi50.Index = 0
+        Me.MenuResi50.Text = "20"
         '
-        'TxtResi100
+        'MenuResi100
         '
-        Me.TxtResi100.Index = 1
-        Me.TxtResi100.Text = "30"
+        Me.MenuResi100.Index = 1
+        Me.MenuResi100.Text = "30"
         '
-        'TxtResi150
+        'MenuResi150
         '
-        Me.TxtResi150.Index = 2
-        Me.TxtResi150.Text = "40"
+        Me.MenuResi150.Index = 2
+        Me.MenuResi150.Text = "40"
         '
-        'TxtResi200
+        'MenuResi200
         '
-        Me.TxtResi200.Index = 3
-        Me.TxtResi200.Text = "50"
+        Me.MenuResi200.Index = 3
+        Me.MenuResi200.Text = "50"
         '
-        'TxtResi250
+        'MenuResi250
         '
-        Me.TxtResi250.Index = 4
-        Me.TxtResi250.Text = "60"
+        Me.MenuResi250.Index = 4
+        Me.MenuResi250.Text = "60"
         '
-        'TxtResi300
+        'MenuResi300
         '
-        Me.TxtResi300.Index = 5
-        Me.TxtResi300.Text = "70"
+        Me.MenuResi300.Index = 5
+        Me.MenuResi300.Text = "70"
         '
         'TxtModEDef
         '
@@ -1585,28 +1585,28 @@ Partial Public Class MainForm
         '
         'ContextEDef
         '
-        Me.ContextEDef.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.TxtEdef100, Me.TxtEdef150, Me.TxtEdef200, Me.TxtEdef250})
+        Me.ContextEDef.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuEdef100, Me.MenuEdef150, Me.MenuEdef200, Me.MenuEdef250})
         Me.ContextEDef.RightToLeft = System.Windows.Forms.RightToLeft.No
         '
-        'TxtEdef100
+        'MenuEdef100
         '
-        Me.TxtEdef100.Index = 0
-        Me.TxtEdef100.Text = "100"
+        Me.MenuEdef100.Index = 0
+        Me.MenuEdef100.Text = "100"
         '
-        'TxtEdef150
+        'MenuEdef150
         '
-        Me.TxtEdef150.Index = 1
-        Me.TxtEdef150.Text = "150"
+        Me.MenuEdef150.Index = 1
+        Me.MenuEdef150.Text = "150"
         '
-        'TxtEdef200
+        'MenuEdef200
         '
-        Me.TxtEdef200.Index = 2
-        Me.TxtEdef200.Text = "200"
+        Me.MenuEdef200.Index = 2
+        Me.MenuEdef200.Text = "200"
         '
-        'TxtEdef250
+        'MenuEdef250
         '
-        Me.TxtEdef250.Index = 3
-        Me.TxtEdef250.Text = "250"
+        Me.MenuEdef250.Index = 3
+        Me.MenuEdef250.Text = "250"
         '
         'TxtModIas
         '
@@ -1622,33 +1622,33 @@ Partial Public Class MainForm
         '
         'ContextIas
         '
-        Me.ContextIas.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.TxtIas20, Me.TxtIas30, Me.TxtIas40, Me.TxtIas50, Me.TxtIas60})
+        Me.ContextIas.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuIas20, Me.MenuIas30, Me.MenuIas40, Me.MenuIas50, Me.MenuIas60})
         Me.ContextIas.RightToLeft = System.Windows.Forms.RightToLeft.No
         '
-        'TxtIas20
+        'MenuIas20
         '
-        Me.TxtIas20.Index = 0
-        Me.TxtIas20.Text = "20"
+        Me.MenuIas20.Index = 0
+        Me.MenuIas20.Text = "20"
         '
-        'TxtIas30
+        'MenuIas30
         '
-        Me.TxtIas30.Index = 1
-        Me.TxtIas30.Text = "30"
+        Me.MenuIas30.Index = 1
+        Me.MenuIas30.Text = "30"
         '
-        'TxtIas40
+        'MenuIas40
         '
-        Me.TxtIas40.Index = 2
-        Me.TxtIas40.Text = "40"
+        Me.MenuIas40.Index = 2
+        Me.MenuIas40.Text = "40"
         '
-        'TxtIas50
+        'MenuIas50
         '
-        Me.TxtIas50.Index = 3
-        Me.TxtIas50.Text = "50"
+        Me.MenuIas50.Index = 3
+        Me.MenuIas50.Text = "50"
         '
-        'TxtIas60
+        'MenuIas60
         '
-        Me.TxtIas60.Index = 4
-        Me.TxtIas60.Text = "60"
+        Me.MenuIas60.Index = 4
+        Me.MenuIas60.Text = "60"
         '
         'TxtModEDam
         '
@@ -1664,38 +1664,38 @@ Partial Public Class MainForm
         '
         'ContxtEDam
         '
-        Me.ContxtEDam.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.TxtEd150, Me.TxtEd200, Me.TxtEd250, Me.TxtEd300, Me.TxtEd350, Me.TxtEd400})
+        Me.ContxtEDam.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuEd150, Me.MenuEd200, Me.MenuEd250, Me.MenuEd300, Me.MenuEd350, Me.MenuEd400})
         Me.ContxtEDam.RightToLeft = System.Windows.Forms.RightToLeft.No
         '
-        'TxtEd150
+        'MenuEd150
         '
-        Me.TxtEd150.Index = 0
-        Me.TxtEd150.Text = "150"
+        Me.MenuEd150.Index = 0
+        Me.MenuEd150.Text = "150"
         '
-        'TxtEd200
+        'MenuEd200
         '
-        Me.TxtEd200.Index = 1
-        Me.TxtEd200.Text = "200"
+        Me.MenuEd200.Index = 1
+        Me.MenuEd200.Text = "200"
         '
-        'TxtEd250
+        'MenuEd250
         '
-        Me.TxtEd250.Index = 2
-        Me.TxtEd250.Text = "250"
+        Me.MenuEd250.Index = 2
+        Me.MenuEd250.Text = "250"
         '
-        'TxtEd300
+        'MenuEd300
         '
-        Me.TxtEd300.Index = 3
-        Me.TxtEd300.Text = "300"
+        Me.MenuEd300.Index = 3
+        Me.MenuEd300.Text = "300"
         '
-        'TxtEd350
+        'MenuEd350
         '
-        Me.TxtEd350.Index = 4
-        Me.TxtEd350.Text = "350"
+        Me.MenuEd350.Index = 4
+        Me.MenuEd350.Text = "350"
         '
-        'TxtEd400
+        'MenuEd400
         '
-        Me.TxtEd400.Index = 5
-        Me.TxtEd400.Text = "400"
+        Me.MenuEd400.Index = 5
+        Me.MenuEd400.Text = "400"
         '
         'ChkModEleDam
         '

@@ -142,42 +142,42 @@ Partial Public Class MainForm
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
     Friend WithEvents ContxtEDam As System.Windows.Forms.ContextMenu
     ''' <summary>
-    ''' Despite the Txt prefix, these shortcut entries are MenuItem objects, not TextBoxes. Their
-    ''' Click events fire on the menu item, and the target TextBox has to be reached some other way.
+    ''' These shortcut entries are MenuItem objects, not TextBoxes. Their Click events fire on the
+    ''' menu item, and the target TextBox has to be reached some other way.
     ''' </summary>
-    Friend WithEvents TxtEd150 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtEd200 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtEd250 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEd150 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEd200 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEd250 As System.Windows.Forms.MenuItem
     Friend WithEvents ContextEleDam As System.Windows.Forms.ContextMenu
-    Friend WithEvents TxtEledam200 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtEledam600 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtEledam800 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEledam200 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEledam600 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEledam800 As System.Windows.Forms.MenuItem
     Friend WithEvents ContextIas As System.Windows.Forms.ContextMenu
-    Friend WithEvents TxtIas20 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtIas30 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtIas40 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtIas50 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtIas60 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuIas20 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuIas30 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuIas40 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuIas50 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuIas60 As System.Windows.Forms.MenuItem
     Friend WithEvents ContextEDef As System.Windows.Forms.ContextMenu
-    Friend WithEvents TxtEdef100 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtEdef150 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtEdef200 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEdef100 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEdef150 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEdef200 As System.Windows.Forms.MenuItem
     Friend WithEvents ContextResi As System.Windows.Forms.ContextMenu
-    Friend WithEvents TxtResi50 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtResi100 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtResi150 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtResi200 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtResi250 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtResi300 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtEdef250 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtEd300 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtEd350 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtEd400 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtEledam400 As System.Windows.Forms.MenuItem
-    Friend WithEvents TxtEledam1000 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuResi50 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuResi100 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuResi150 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuResi200 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuResi250 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuResi300 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEdef250 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEd300 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEd350 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEd400 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEledam400 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuEledam1000 As System.Windows.Forms.MenuItem
     Friend WithEvents ContextMenu2 As System.Windows.Forms.ContextMenu
     Friend WithEvents ContexFcr As System.Windows.Forms.ContextMenu
-    Friend WithEvents TxtFcr10 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuFcr10 As System.Windows.Forms.MenuItem
     Friend WithEvents ChkRune21 As System.Windows.Forms.CheckBox
 
     'Required by the Windows Form Designer

@@ -71,7 +71,7 @@ Public Class JobTests
         Click(Main.ChkModEDam)
         AssertListed("Steel", "Insight", "Call to Arms", "Breath of the Dying", "Chaos", "Crescent Moon")
         Raise(Main.ContxtEDam, "OnPopup", EventArgs.Empty)
-        Main.TxtEd300.PerformClick()
+        Main.MenuEd300.PerformClick()
         Assert.Equal("300", Main.TxtModEDam.Text)
         AssertListed("Breath of the Dying", "Chaos")
         Click(Main.ChkModEDam)
